@@ -1,0 +1,4 @@
+Partial Class Schedule
+    Inherits System.Windows.Forms.Form
+
+End Class
