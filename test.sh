@@ -1,0 +1,21 @@
+#!/usr/bin/env bash
+# Installs what the build and the tests need (Debian's mono-complete, xvfb and gcc), builds every
+# part and runs every test suite; the last line sums them up as "N passed, N failed".
+set -u
+cd "$(dirname "$0")"
+export DEBIAN_FRONTEND=noninteractive MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
+if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v gcc >/dev/null; then
+  { apt-get update && apt-get install -y mono-complete xvfb xauth gcc; } >/dev/null || exit 1
+fi
+for project in 002_NorsaDex/tests/NorsaDex.Tests.vbproj 001_DalraRa/src/DalraRa.vbproj 004_ZalneVel/src/ZalneVel.vbproj; do
+  dotnet build -nologo -v q "$project" || exit 1
+done
+passed=0 failed=0
+suite() {
+  local out; out=$("$@" 2>&1 | tee /dev/stderr | grep -E '^[0-9]+ passed, [0-9]+ failed$' | tail -n 1)
+  if [ -z "$out" ]; then failed=$((failed + 1)); return; fi
+  set -- $out; passed=$((passed + $1)); failed=$((failed + $3))
+}
+suite xvfb-run -a mono 002_NorsaDex/tests/bin/Debug/net48/NorsaDex.Tests.exe
+echo "$passed passed, $failed failed"
+[ "$failed" -eq 0 ]
