@@ -7,6 +7,8 @@ export DEBIAN_FRONTEND=noninteractive MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT
 if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v gcc >/dev/null; then
   { apt-get update && apt-get install -y mono-complete xvfb xauth gcc; } >/dev/null || exit 1
 fi
+mkdir -p stubs/windows-hid/bin
+gcc -shared -fPIC -o stubs/windows-hid/bin/libwindowshid.so stubs/windows-hid/windows_hid.c || exit 1
 for project in 002_NorsaDex/tests/NorsaDex.Tests.vbproj 001_DalraRa/src/DalraRa.vbproj 004_ZalneVel/src/ZalneVel.vbproj; do
   dotnet build -nologo -v q "$project" || exit 1
 done

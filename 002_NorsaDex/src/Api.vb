@@ -1,5 +1,39 @@
 Imports System.Runtime.InteropServices
 Module Api
+    <DllImport("kernel32.dll", EntryPoint:="CloseHandle", SetLastError:=True)> _
+    Public Function CloseHandle(Handle As IntPtr) As Boolean
+    End Function
+
+    ''' <summary>
+    ''' On failure this returns INVALID_HANDLE_VALUE (-1), not zero.
+    ''' </summary>
+    <DllImport("kernel32.dll", EntryPoint:="CreateFile", CharSet:=CharSet.Auto, SetLastError:=True)> _
+    Public Function CreateFile(FileName As String, DesiredAccess As Integer, ShareMode As Integer, SecurityAttributes As IntPtr, CreationDisposition As Integer, FlagsAndAttributes As Integer, TemplateFile As IntPtr) As IntPtr
+    End Function
+
+    ''' <summary>
+    ''' The buffer's first byte is the report ID; the board fills the rest.
+    ''' </summary>
+    <DllImport("hid.dll", EntryPoint:="HidD_GetInputReport", SetLastError:=True)> _
+    Public Function HidD_GetInputReport(HidDeviceObject As IntPtr, <[In], Out> ReportBuffer As Byte(), ReportBufferLength As Integer) As Boolean
+    End Function
+
+    ''' <summary>
+    ''' Both string calls fill the buffer with UTF-16 text and its terminating zero, whatever the
+    ''' process's character set.
+    ''' </summary>
+    <DllImport("hid.dll", EntryPoint:="HidD_GetProductString", SetLastError:=True)> _
+    Public Function HidD_GetProductString(HidDeviceObject As IntPtr, <[In], Out> Buffer As Byte(), BufferLength As Integer) As Boolean
+    End Function
+
+    <DllImport("hid.dll", EntryPoint:="HidD_GetSerialNumberString", SetLastError:=True)> _
+    Public Function HidD_GetSerialNumberString(HidDeviceObject As IntPtr, <[In], Out> Buffer As Byte(), BufferLength As Integer) As Boolean
+    End Function
+
+    <DllImport("hid.dll", EntryPoint:="HidD_SetOutputReport", SetLastError:=True)> _
+    Public Function HidD_SetOutputReport(HidDeviceObject As IntPtr, ReportBuffer As Byte(), ReportBufferLength As Integer) As Boolean
+    End Function
+
     ''' <summary>
     ''' SetLastError lets Marshal.GetLastWin32Error report why a call failed.
     ''' </summary>
