@@ -9,7 +9,7 @@ if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command
 fi
 mkdir -p stubs/windows-hid/bin
 gcc -shared -fPIC -o stubs/windows-hid/bin/libwindowshid.so stubs/windows-hid/windows_hid.c || exit 1
-for project in 002_NorsaDex/tests/NorsaDex.Tests.vbproj 001_DalraRa/src/DalraRa.vbproj 004_ZalneVel/src/ZalneVel.vbproj; do
+for project in 002_NorsaDex/tests/NorsaDex.Tests.vbproj 001_DalraRa/tests/DalraRa.Tests.vbproj 004_ZalneVel/src/ZalneVel.vbproj; do
   dotnet build -nologo -v q "$project" || exit 1
 done
 passed=0 failed=0
@@ -19,5 +19,6 @@ suite() {
   set -- $out; passed=$((passed + $1)); failed=$((failed + $3))
 }
 suite xvfb-run -a mono 002_NorsaDex/tests/bin/Debug/net48/NorsaDex.Tests.exe
+suite xvfb-run -a mono 001_DalraRa/tests/bin/Debug/net48/DalraRa.Tests.exe
 echo "$passed passed, $failed failed"
 [ "$failed" -eq 0 ]
