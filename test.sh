@@ -9,7 +9,7 @@ if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command
 fi
 mkdir -p stubs/windows-hid/bin
 gcc -shared -fPIC -o stubs/windows-hid/bin/libwindowshid.so stubs/windows-hid/windows_hid.c || exit 1
-for project in 002_NorsaDex/tests/NorsaDex.Tests.vbproj 001_DalraRa/tests/DalraRa.Tests.vbproj 004_ZalneVel/src/ZalneVel.vbproj; do
+for project in 002_NorsaDex/tests/NorsaDex.Tests.vbproj 001_DalraRa/tests/DalraRa.Tests.vbproj 004_ZalneVel/tests/ZalneVel.Tests.vbproj; do
   dotnet build -nologo -v q "$project" || exit 1
 done
 passed=0 failed=0
@@ -20,5 +20,6 @@ suite() {
 }
 suite xvfb-run -a mono 002_NorsaDex/tests/bin/Debug/net48/NorsaDex.Tests.exe
 suite xvfb-run -a mono 001_DalraRa/tests/bin/Debug/net48/DalraRa.Tests.exe
+suite xvfb-run -a mono 004_ZalneVel/tests/bin/Debug/net48/ZalneVel.Tests.exe
 echo "$passed passed, $failed failed"
 [ "$failed" -eq 0 ]
