@@ -7,9 +7,13 @@ export DEBIAN_FRONTEND=noninteractive MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT
 if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v gcc >/dev/null; then
   { apt-get update && apt-get install -y mono-complete xvfb xauth gcc; } >/dev/null || exit 1
 fi
+# The Ethernet stand-in board that the NorsaDex tests' App.config names.
+python3 stubs/ethernet-board/board.py 5025 &
+board=$!
+trap 'kill $board 2>/dev/null' EXIT
 mkdir -p stubs/windows-hid/bin
 gcc -shared -fPIC -o stubs/windows-hid/bin/libwindowshid.so stubs/windows-hid/windows_hid.c || exit 1
-for project in 002_NorsaDex/tests/NorsaDex.Tests.vbproj 001_DalraRa/tests/DalraRa.Tests.vbproj 004_ZalneVel/tests/ZalneVel.Tests.vbproj; do
+for project in 002_NorsaDex/tests/NorsaDex.Tests.vbproj 002_NorsaDex/example/NorsaDexExample.vbproj 001_DalraRa/tests/DalraRa.Tests.vbproj 004_ZalneVel/tests/ZalneVel.Tests.vbproj; do
   dotnet build -nologo -v q "$project" || exit 1
 done
 passed=0 failed=0

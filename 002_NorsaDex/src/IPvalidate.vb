@@ -2,7 +2,7 @@ Imports System.Runtime.InteropServices
 Imports System.Text
 Public Class IPvalidate
 
-    Friend WithEvents DaltalinCom As New SolnoTia
+    Friend WithEvents DaltalinCom As New YMTCPData
 
     Private Sub btnGetSetData_Click(sender As Object, e As EventArgs) Handles btnGetSetData.Click
         DaltalinCom.IP_Parameter_Abrufen()

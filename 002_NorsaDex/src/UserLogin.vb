@@ -1,6 +1,6 @@
 Public Class UserLogin
 
-    Friend WithEvents DaltalinCom As SolnoTia = New SolnoTia()
+    Friend WithEvents DaltalinCom As YMTCPData = New YMTCPData()
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Me.Close()
