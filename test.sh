@@ -17,13 +17,18 @@ for project in 002_NorsaDex/tests/NorsaDex.Tests.vbproj 002_NorsaDex/example/Nor
   dotnet build -nologo -v q "$project" || exit 1
 done
 passed=0 failed=0
+# Runs one suite and adds up its closing counts; a suite that ends without them counts as a failure.
 suite() {
-  local out; out=$("$@" 2>&1 | tee /dev/stderr | grep -E '^[0-9]+ passed, [0-9]+ failed$' | tail -n 1)
-  if [ -z "$out" ]; then failed=$((failed + 1)); return; fi
-  set -- $out; passed=$((passed + $1)); failed=$((failed + $3))
+  local log counts; log=$(mktemp)
+  "$@" >"$log" 2>&1; cat "$log"
+  counts=$(sed -nE 's/^([0-9]+) passed, ([0-9]+) failed$/\1 \2/p; s/.*Failed: +([0-9]+), Passed: +([0-9]+).*/\2 \1/p' "$log" | tail -n 1)
+  rm -f "$log"
+  if [ -z "$counts" ]; then failed=$((failed + 1)); return; fi
+  set -- $counts; passed=$((passed + $1)); failed=$((failed + $2))
 }
 suite xvfb-run -a mono 002_NorsaDex/tests/bin/Debug/net48/NorsaDex.Tests.exe
 suite xvfb-run -a mono 001_DalraRa/tests/bin/Debug/net48/DalraRa.Tests.exe
 suite xvfb-run -a mono 004_ZalneVel/tests/bin/Debug/net48/ZalneVel.Tests.exe
+suite dotnet test -nologo 003_DemoUSBConsole/tests/DemoUSBConsole.Tests.csproj
 echo "$passed passed, $failed failed"
 [ "$failed" -eq 0 ]

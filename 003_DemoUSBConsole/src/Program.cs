@@ -27,6 +27,9 @@ internal class Program
         #region Define events for Ctrl+Break or Ctrl-C
         using CancellationTokenSource cts = new ();
 
+        // Every key needs the server, which only ServerStart creates.
+        await ServerStart();
+
         var term_sigs = new List<PosixSignalRegistration>();
         if (OperatingSystem.IsLinux() || OperatingSystem.IsMacOS()) {
             // Setting Cancel keeps the runtime from terminating the process, so CancelAsync can
@@ -182,7 +185,8 @@ internal class Program
             while (bRet is null) {
                 switch (server.ServerConnected) {
                     case ConnectionStatus.ActiveConnection when server.DevicesConnected.Count > 0:
-                        currentDevice = server.DevicesConnected[0];
+                        // Keeps the device that the arrow keys chose.
+                        currentDevice ??= server.DevicesConnected[0];
                         bRet = true;
                         break;
 

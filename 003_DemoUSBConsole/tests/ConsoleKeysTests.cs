@@ -1,0 +1,70 @@
+using System.Diagnostics;
+using System.Text;
+
+using Xunit;
+
+/// <summary>
+/// The built program in a pseudo-terminal (util-linux's script), with two stand-in boards, driven
+/// by the keys its screen lists.
+/// </summary>
+public class ConsoleKeysTests
+{
+    private readonly StringBuilder screen = new();
+
+    private string Screen() {
+        lock (screen) return screen.ToString();
+    }
+
+    private int Prompts() => Screen().Split("Enter option: ").Length - 1;
+
+    /// <summary>
+    /// Waits until the text shows, for at most 30 seconds (Space's write waits 15 of them).
+    /// </summary>
+    private bool WaitFor(Func<bool> shown) {
+        for (DateTime until = DateTime.Now.AddSeconds(30); DateTime.Now < until; Thread.Sleep(50))
+            if (shown()) return true;
+        return false;
+    }
+
+    [Fact]
+    public void KeysWriteReadAndChooseTheBoards() {
+        ProcessStartInfo start = new("script", ["-qfec", $"stty cols 120 rows 50; exec dotnet '{Path.Combine(AppContext.BaseDirectory, "DemoUSBConsole.dll")}'", "/dev/null"]) {
+            RedirectStandardInput = true,
+            RedirectStandardOutput = true,
+        };
+        start.Environment["TERM"] = "xterm";
+        start.Environment["DALTALIN_USB_BOARDS"] = "USB-OPT8 A:1.2;USB-OPT8 B:2.0";
+        using Process program = Process.Start(start)!;
+        Task.Run(() => {
+            char[] buffer = new char[4096];
+            for (int n; (n = program.StandardOutput.Read(buffer, 0, buffer.Length)) > 0;)
+                lock (screen) screen.Append(buffer, 0, n);
+        });
+        void Key(string keys) {
+            int prompts = Prompts();
+            program.StandardInput.Write(keys);
+            program.StandardInput.Flush();
+            Assert.True(WaitFor(() => Prompts() > prompts), $"no prompt after {keys}: {Screen()}");
+        }
+        try {
+            Assert.True(WaitFor(() => Screen().Contains("Device(s) connected: USB-OPT8 A, USB-OPT8 B")), Screen());
+
+            Key("\u001b[A");
+            Key(" ");
+            Key("\u001bOP");
+            Assert.Contains("Output1=1, Input1=1", Screen());
+            Assert.Contains("Output8=1, Input8=1", Screen());
+
+            Key("\u001b[C");
+            Key("\u001b[18~");
+            Assert.Contains("Version 2.0 ", Screen());
+            Assert.Contains("Device USB-OPT8 B ", Screen());
+
+            program.StandardInput.Write("\u001b");
+            program.StandardInput.Flush();
+            Assert.True(program.WaitForExit(10000), "Esc ends the program");
+        } finally {
+            if (!program.HasExited) program.Kill(true);
+        }
+    }
+}
