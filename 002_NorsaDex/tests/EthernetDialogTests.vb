@@ -72,6 +72,12 @@ Module EthernetDialogTests
             form.Dispose()
         Next
         Same(before, Board("IP")(1), "the board's settings")
+
+        Dim typed As New KeyPressEventArgs("x"c)
+        Dim dialog = Opened(Of IPvalidate)()
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of TextBox)(dialog, "txtNewPort"), {typed})
+        Check(typed.Handled, "a letter is kept out of the port field")
+        Same("Please enter only number", Find(Of Label)(dialog, "Label2").Text, "error")
     End Sub
 
     Public Sub UserLoginSetsFetchesAndDeletesASlot()

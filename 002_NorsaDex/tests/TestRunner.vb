@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports Microsoft.VisualBasic.ApplicationServices
 Imports System.Threading
 
 ''' <summary>
@@ -48,6 +49,23 @@ Public Module TestRunner
         Loop While DateTime.Now < until
         Return False
     End Function
+
+    ''' <summary>
+    ''' What a program's start does: My.Application creates the main form, which is then shown.
+    ''' </summary>
+    Public Function StartedMainForm(app As WindowsFormsApplicationBase) As Form
+        GetType(WindowsFormsApplicationBase).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
+        Dim form = CType(GetType(WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app), Form)
+        form.Show()
+        Return form
+    End Function
+
+    ''' <summary>
+    ''' A user's click on a checkbox: it toggles and raises Click.
+    ''' </summary>
+    Public Sub ClickOn(box As CheckBox)
+        GetType(CheckBox).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
 
     Public Function Find(Of T As Control)(parent As Control, name As String) As T
         Return CType(parent.Controls.Find(name, True).Single(), T)

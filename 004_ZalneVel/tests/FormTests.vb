@@ -1,25 +1,19 @@
-Imports System.Reflection
-Imports Microsoft.VisualBasic.ApplicationServices
-
 ''' <summary>
 ''' The 32-relay program's window as its start makes it, on the Windows HID stand-in.
 ''' </summary>
 Module FormTests
     Public Sub SwitchesABankAndTheWatchdog()
         Environment.SetEnvironmentVariable("NORSADEX_HID_BOARDS", "2:USB-REL32:R32-2")
-        Dim app = ZalneVel.My.MyProject.Application
-        GetType(WindowsFormsApplicationBase).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
-        Dim form = CType(GetType(WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app), ZalneVel.frmMain_USB_REL_32)
         Dim board As New DeviceServer With {.ReadAllDevicesInterval = 20}
         board.Start()
-        form.Show()
+        Dim form = CType(StartedMainForm(ZalneVel.My.MyProject.Application), ZalneVel.frmMain_USB_REL_32)
         Try
             Check(WaitFor(Function() form.ComboBox1.Items.Count = 1), "board listed")
             form.ComboBox1.SelectedIndex = 0
             Same("USB-REL32 R32-2", form.txtProduktName.Text & " " & form.txtSerialNr.Text, "product name and serial number")
 
             ' Relay 20 is bank 3's fourth relay: bit 8 of the board's third byte.
-            GetType(CheckBox).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.CheckBox20, {EventArgs.Empty})
+            ClickOn(form.CheckBox20)
             Same("Succeeded", form.WriteOutput.Text, "status")
             Same("0 0 8 0", String.Join(" ", {board.ReadFromDevice(2)}.SelectMany(Function(r) {r.RelaisCount1, r.RelaisCount2, r.RelaisCount3, r.RelaisCount4})), "relay bytes")
             board.SEND_OUTPUT_STATUS_32(2, 0, 0, 16, 128)
