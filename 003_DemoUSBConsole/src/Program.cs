@@ -170,14 +170,15 @@ internal class Program
         /// </summary>
         async Task<bool> ServerStart() {
             bool? bRet = null;
-            // Reuses an existing server, but the handlers below are attached again on every call,
-            // so each call adds another subscription.
-            server ??= new USBDevicesServer();
+            // Reuses an existing server; the handlers below are attached once, when it is created.
+            if (server is null) {
+                server ??= new USBDevicesServer();
 
-            server.USBDevicesFound += Server_USBDevicesFound;
-            server.USBDeviceConnected += Server_USBDeviceConnected;
-            server.USBDeviceDataReceived += Server_USBDeviceDataReceived;
-            server.USBDeviceDisconnected += Server_USBDeviceDisconnected;
+                server.USBDevicesFound += Server_USBDevicesFound;
+                server.USBDeviceConnected += Server_USBDeviceConnected;
+                server.USBDeviceDataReceived += Server_USBDeviceDataReceived;
+                server.USBDeviceDisconnected += Server_USBDeviceDisconnected;
+            }
             await server.Connect();
 
             // Polls until the connection is active with at least one device (true) or is in error
@@ -194,8 +195,8 @@ internal class Program
                         bRet = false;
                         break;
                 }
-                // Indexes element 0 on every pass, so this throws when the device list is empty.
-                Screen.WriteDevices(server.DevicesConnected, server.DevicesConnected[0]);
+                // An empty device list draws "No device connected".
+                Screen.WriteDevices(server.DevicesConnected, server.DevicesConnected.FirstOrDefault());
                 await Task.Delay(1, cts.Token);
             }
 

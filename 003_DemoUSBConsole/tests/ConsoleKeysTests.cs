@@ -26,20 +26,32 @@ public class ConsoleKeysTests
         return false;
     }
 
-    [Fact]
-    public void KeysWriteReadAndChooseTheBoards() {
+    private Process Start(string boards) {
         ProcessStartInfo start = new("script", ["-qfec", $"stty cols 120 rows 50; exec dotnet '{Path.Combine(AppContext.BaseDirectory, "DemoUSBConsole.dll")}'", "/dev/null"]) {
             RedirectStandardInput = true,
             RedirectStandardOutput = true,
         };
         start.Environment["TERM"] = "xterm";
-        start.Environment["DALTALIN_USB_BOARDS"] = "USB-OPT8 A:1.2;USB-OPT8 B:2.0";
-        using Process program = Process.Start(start)!;
+        start.Environment["DALTALIN_USB_BOARDS"] = boards;
+        Process program = Process.Start(start)!;
         Task.Run(() => {
             char[] buffer = new char[4096];
             for (int n; (n = program.StandardOutput.Read(buffer, 0, buffer.Length)) > 0;)
                 lock (screen) screen.Append(buffer, 0, n);
         });
+        return program;
+    }
+
+    private static void Escape(Process program) {
+        program.StandardInput.Write("\u001b");
+        program.StandardInput.Flush();
+        Assert.True(program.WaitForExit(10000), "Esc ends the program");
+        Assert.Equal(0, program.ExitCode);
+    }
+
+    [Fact]
+    public void KeysWriteReadAndChooseTheBoards() {
+        using Process program = Start("USB-OPT8 A:1.2;USB-OPT8 B:2.0");
         void Key(string keys) {
             int prompts = Prompts();
             program.StandardInput.Write(keys);
@@ -57,12 +69,21 @@ public class ConsoleKeysTests
 
             Key("\u001b[C");
             Key("\u001b[18~");
-            Assert.Contains("Version 2.0 ", Screen());
+            Assert.Single(Screen().Split("Version 2.0 ").Skip(1));
             Assert.Contains("Device USB-OPT8 B ", Screen());
 
-            program.StandardInput.Write("\u001b");
-            program.StandardInput.Flush();
-            Assert.True(program.WaitForExit(10000), "Esc ends the program");
+            Escape(program);
+        } finally {
+            if (!program.HasExited) program.Kill(true);
+        }
+    }
+
+    [Fact]
+    public void StartWithNoBoardWaitsForEsc() {
+        using Process program = Start("");
+        try {
+            Assert.True(WaitFor(() => Screen().Contains("No device connected")), Screen());
+            Escape(program);
         } finally {
             if (!program.HasExited) program.Kill(true);
         }
