@@ -3,9 +3,7 @@
 ''' </summary>
 Module FormTests
     Public Sub ListsBoardsAndSwitchesTheSelectedOne()
-        Environment.SetEnvironmentVariable("NORSADEX_HID_BOARDS", "1:USB-REL4:R4-1;3:USB-REL4:R4-3;3:USB-REL4:R4-4")
-        Dim board As New DeviceServer With {.ReadAllDevicesInterval = 20}
-        board.Start()
+        Dim board = StartServer("1:USB-REL4:R4-1;3:USB-REL4:R4-3;3:USB-REL4:R4-4")
         Dim form = CType(StartedMainForm(DalraRa.My.MyProject.Application), DalraRa.frmMain_USB_REL_4)
         Check(form Is DalraRa.My.MyProject.Forms.frmMain_USB_REL_4, "the main form is the default instance")
         Try

@@ -5,13 +5,6 @@ Imports System.Collections.Concurrent
 ''' boards NORSADEX_HID_BOARDS names.
 ''' </summary>
 Module DeviceServerTests
-    Private Function StartServer(boards As String) As DeviceServer
-        Environment.SetEnvironmentVariable("NORSADEX_HID_BOARDS", boards)
-        Dim server As New DeviceServer With {.ReadAllDevicesInterval = 20}
-        server.Start()
-        Return server
-    End Function
-
     Public Sub BoardsComeAndGoWithTheirEvents()
         Dim changes As New ConcurrentQueue(Of String)
         Dim server As New DeviceServer With {.ReadAllDevicesInterval = 20}

@@ -67,6 +67,17 @@ Public Module TestRunner
         GetType(CheckBox).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>
+    ''' A DeviceServer checking every 20 ms on the Windows HID stand-in's boards, as
+    ''' NORSADEX_HID_BOARDS names them.
+    ''' </summary>
+    Public Function StartServer(boards As String) As DeviceServer
+        Environment.SetEnvironmentVariable("NORSADEX_HID_BOARDS", boards)
+        Dim server As New DeviceServer With {.ReadAllDevicesInterval = 20}
+        server.Start()
+        Return server
+    End Function
+
     Public Function Find(Of T As Control)(parent As Control, name As String) As T
         Return CType(parent.Controls.Find(name, True).Single(), T)
     End Function

@@ -3,9 +3,7 @@
 ''' </summary>
 Module FormTests
     Public Sub SwitchesABankAndTheWatchdog()
-        Environment.SetEnvironmentVariable("NORSADEX_HID_BOARDS", "2:USB-REL32:R32-2")
-        Dim board As New DeviceServer With {.ReadAllDevicesInterval = 20}
-        board.Start()
+        Dim board = StartServer("2:USB-REL32:R32-2")
         Dim form = CType(StartedMainForm(ZalneVel.My.MyProject.Application), ZalneVel.frmMain_USB_REL_32)
         Try
             Check(WaitFor(Function() form.ComboBox1.Items.Count = 1), "board listed")
