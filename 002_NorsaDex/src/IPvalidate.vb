@@ -39,9 +39,15 @@ Public Class IPvalidate
             Exit Sub
         End If
 
-        ' MaxLength 5 keeps the text at 99999 or less, which fits an Integer, so 65536 to 99999
-        ' are caught here.
-        If CInt(txtNewPort.Text) > 65535 Then
+        ' The key filter doesn't cover pasted text or the port that the device data filled in.
+        Dim port As Integer
+        If Not Integer.TryParse(txtNewPort.Text, Globalization.NumberStyles.None, Nothing, port) Then
+            Label2.Visible = True
+            Label2.Text = "Please enter only number"
+            Exit Sub
+        End If
+
+        If port > 65535 Then
             Label2.Visible = True
             Label2.Text = "Valid port numbers are 0 to 65535"
             Exit Sub

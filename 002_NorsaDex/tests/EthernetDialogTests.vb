@@ -64,7 +64,8 @@ Module EthernetDialogTests
                        ({"txtNewSubmaske", "255.255.0", "The Submaske is not in proper format!"}),
                        ({"txtNewGateway", "gateway", "The Gateway is not in proper format!"}),
                        ({"txtNewPort", "", "The Port field can not be empty"}),
-                       ({"txtNewPort", "70000", "Valid port numbers are 0 to 65535"})}
+                       ({"txtNewPort", "70000", "Valid port numbers are 0 to 65535"}),
+                       ({"txtNewPort", "80a", "Please enter only number"})}
             Dim form = Opened(Of IPvalidate)()
             Find(Of TextBox)(form, c(0)).Text = c(1)
             Same(0, MessageBoxesOf(Sub() Find(Of Button)(form, "btnSetNewData").PerformClick()).Count, "nothing sent for " & c(1))
