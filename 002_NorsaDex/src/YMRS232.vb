@@ -453,8 +453,8 @@ Public Class YMRS232
             ' Each Byte is written as decimal text. For example, TOvalue 10 and Ch1 3 give
             ' "0,1,1,10,1,3,". RunWorkerAsync throws if the worker is still running, and that
             ' exception is swallowed here. Re-arming therefore resends the command but keeps the
-            ' existing ping loop, and arming again before a cancelled worker has finished starts
-            ' no new loop.
+            ' existing ping loop. TIMEOUT_DISABLE waits for the cancelled worker to finish, so
+            ' arming after it starts a new loop.
             SendRS232("0,1,1," & TOvalue & ",1," & Ch1 & "," & Ch2 & "," & Ch3 & "," & Ch4 & "," & Ch5 & "," & Ch6 & "," & Ch7 & "," & Ch8 & ",")
             BGW.WorkerSupportsCancellation = True
             BGW.WorkerReportsProgress = True
@@ -543,10 +543,14 @@ Public Class YMRS232
 
 
     Public Sub TIMEOUT_DISABLE()
-        ' This only requests cancellation. The worker may still be sleeping, and it can send one
-        ' more ping after the disable command below.
+        ' The worker may still be sleeping, and it can send one more ping after the disable
+        ' command below. The wait until it has finished lets the next TIMEOUT_INTERVAL_AND_CHANNEL
+        ' call start a new ping loop instead of failing on the busy worker.
         BGW.CancelAsync()
         SendRS232("0,0,0,0,0,")
+        Do While BGW.IsBusy
+            Application.DoEvents()
+        Loop
     End Sub
 
     Public Sub SEND_STATUS_64(SendeByte1 As String,
@@ -610,12 +614,13 @@ Public Class YMRS232
         ' Blocks on the serial event thread until the "€" terminator arrives, then splits the
         ' frame on "|". The port's Windows-1252 encoding gives "€" a single-byte form, so the
         ' terminator is matched byte for byte. Field 0 selects the case below, field 1 becomes the
-        ' device name and field 2 the serial number. This handler has no Try, so a frame with
-        ' fewer fields than its case reads throws IndexOutOfRangeException partway through;
-        ' properties set before the failing index keep their new values.
+        ' device name and field 2 the serial number. A frame with fewer fields than its case reads
+        ' is dropped at the first missing field, without Connected; properties set before that
+        ' field keep their new values.
         Dim daten As String() = Split(COM_Port_RS232.ReadTo("€"), "|")
         Dim Comand = CType(daten(0).Trim, String)
 
+        Try
         Select Case Comand
             ' This closes the port from inside its own DataReceived handler, then raises
             ' Disconnected on that thread. YM_TimeOutTriggered is cleared first so it reads 0
@@ -1025,6 +1030,8 @@ Public Class YMRS232
                 YM_SerialNR = "SN: " & daten(2).Trim
                 RaiseEvent Connected()
         End Select
+        Catch ex As IndexOutOfRangeException
+        End Try
     End Sub
 
     ''' <summary>
