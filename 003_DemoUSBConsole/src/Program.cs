@@ -121,7 +121,7 @@ internal class Program
                             await ActiveWatchdogTimeout();
                             break;
 
-                        case ClearConsoleKey.EraseEndOfFile:
+                        case ClearConsoleKey.F9:
                             await UnActiveWatchdogTimeout();
                             break;
 

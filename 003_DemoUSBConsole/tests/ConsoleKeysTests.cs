@@ -72,6 +72,13 @@ public class ConsoleKeysTests
             Assert.Single(Screen().Split("Version 2.0 ").Skip(1));
             Assert.Contains("Device USB-OPT8 B ", Screen());
 
+            // F8 switches the watchdog on, F9 off again.
+            string Watchdog() => Screen().Split("WatchDog Timeout: ")[^1];
+            Key("\u001b[19~");
+            Assert.True(WaitFor(() => Watchdog().StartsWith("Active")), Screen());
+            Key("\u001b[20~");
+            Assert.True(WaitFor(() => Watchdog().StartsWith("Not Active")), Screen());
+
             Escape(program);
         } finally {
             if (!program.HasExited) program.Kill(true);
