@@ -6,8 +6,6 @@ using Daltalin.USB;
 using Daltalin.USB.Devices;
 using Daltalin.USB.Enums;
 
-using ClearConsoleKey = System.ConsoleKey;
-
 /// <summary>
 /// Project daltalin-demo-usb-console
 /// </summary>
@@ -93,61 +91,61 @@ internal class Program
                     // screen.
                     ConsoleKeyInfo mInfo = Console.ReadKey(intercept: true);
                     switch (mInfo.Key) {
-                        case ClearConsoleKey.Escape:
+                        case ConsoleKey.Escape:
                             cts.Cancel();
                             _ = await CancelAsync();
                             break;
 
                         // Plain C and Backspace keys act as quit keys only on these platforms.
-                        case ClearConsoleKey.C when OperatingSystem.IsLinux():
-                        case ClearConsoleKey.Backspace when OperatingSystem.IsMacOS():
+                        case ConsoleKey.C when OperatingSystem.IsLinux():
+                        case ConsoleKey.Backspace when OperatingSystem.IsMacOS():
                             cts.Cancel();
                             _ = await CancelAsync();
                             break;
 
-                        case ClearConsoleKey.F1:
+                        case ConsoleKey.F1:
                             await GetAllDeviceState();
                             break;
 
-                        case ClearConsoleKey.F6:
+                        case ConsoleKey.F6:
                             await GetDeviceState();
                             break;
 
-                        case ClearConsoleKey.F7:
+                        case ConsoleKey.F7:
                             await GetDeviceVersion();
                             break;
 
-                        case ClearConsoleKey.F8:
+                        case ConsoleKey.F8:
                             await ActiveWatchdogTimeout();
                             break;
 
-                        case ClearConsoleKey.F9:
+                        case ConsoleKey.F9:
                             await UnActiveWatchdogTimeout();
                             break;
 
-                        case ClearConsoleKey.UpArrow:
+                        case ConsoleKey.UpArrow:
                             for (int i = 0; i < outputs.Length; i++)
                                 outputs[i] = true;
                             break;
 
-                        case ClearConsoleKey.DownArrow:
+                        case ConsoleKey.DownArrow:
                             for (int i = 0; i < outputs.Length; i++)
                                 outputs[i] = false;
                             break;
 
-                        case ClearConsoleKey.Enter:
+                        case ConsoleKey.Enter:
                             await SendData();
                             break;
 
-                        case ClearConsoleKey.Spacebar:
+                        case ConsoleKey.Spacebar:
                             await SendData(false);
                             break;
 
-                        case ClearConsoleKey.LeftArrow or ClearConsoleKey.RightArrow:
+                        case ConsoleKey.LeftArrow or ConsoleKey.RightArrow:
                             {
                                 if (server is not null && server.DevicesConnected.Count > 0) {
                                     // Determines the direction to move the index
-                                    int i = mInfo.Key == ClearConsoleKey.RightArrow ? 1 : -1;
+                                    int i = mInfo.Key == ConsoleKey.RightArrow ? 1 : -1;
                                     currentDevice = server.DevicesConnected[
                                         (server.DevicesConnected.Count + GetCurrentDeviceIndex(server.DevicesConnected, currentDevice) + i) % server.DevicesConnected.Count];
                                     Screen.WriteDevices(server.DevicesConnected, currentDevice);
