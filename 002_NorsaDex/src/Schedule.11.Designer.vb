@@ -1,4 +1,0 @@
-Partial Class Schedule
-    Inherits System.Windows.Forms.Form
-
-End Class
