@@ -23,8 +23,6 @@ Public Class frmMain_USB_REL_4
     End Sub
 
     Private Sub _server_OnRead(device As NorsaDex.Device, data As NorsaDex.ReadData) Handles YMcom.OnRead
-        Dim txt = String.Format("Device Read (Addresse {0}): {1}", device.Adresse, data.RelaisCount1)
-
         ' Invoke runs the block on the form's UI thread, so it may touch the controls.
         Me.Invoke(
             Sub()
